@@ -17,6 +17,8 @@ Public Class SqlServerStandIn
         Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
         probe.Stop()
         _database = IO.Path.Combine(IO.Path.GetTempPath(), "smartestate-test-" & Guid.NewGuid().ToString("N") & ".db")
+        ConnectionString = "Data Source=127.0.0.1," & port & ";Initial Catalog=SmartEstate;User ID=SmartEstate;Password=SmartEstate"
+        SmartEstate.My.MySettings.Default("SmartEstateConnectionString") = ConnectionString
         Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""", IO.Path.Combine(folder, "SqlServer.exe"), port, _database, IO.Path.Combine(folder, "SmartEstate.sql")))
         start.UseShellExecute = False
         _process = Process.Start(start)
@@ -27,12 +29,13 @@ Public Class SqlServerStandIn
                 End Using
                 Exit Do
             Catch ex As SocketException
-                If DateTime.Now > deadline Then Throw
+                If DateTime.Now > deadline Then
+                    Dispose()
+                    Throw
+                End If
                 Threading.Thread.Sleep(100)
             End Try
         Loop
-        ConnectionString = "Data Source=127.0.0.1," & port & ";Initial Catalog=SmartEstate;User ID=SmartEstate;Password=SmartEstate"
-        SmartEstate.My.MySettings.Default("SmartEstateConnectionString") = ConnectionString
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

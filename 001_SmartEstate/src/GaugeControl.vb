@@ -16,6 +16,13 @@ Namespace GaugeEditBox
 
         Public Sub New()
             Me.DoubleBuffered = True
+            AddHandler Me.DataBindings.CollectionChanged, AddressOf BindingAdded
+        End Sub
+
+        ' A row without a rating shows the gauge at its start: Value is an Integer, which a null
+        ' can't become.
+        Private Sub BindingAdded(ByVal sender As Object, ByVal e As System.ComponentModel.CollectionChangeEventArgs)
+            If e.Action = System.ComponentModel.CollectionChangeAction.Add Then CType(e.Element, Binding).NullValue = _min
         End Sub
 
         Public Property Min() As Integer

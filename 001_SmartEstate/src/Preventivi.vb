@@ -12,6 +12,7 @@ Public Class Preventivi
         Catch ex As Exception
 
         End Try
+        WriteBindings(Me, Me.PreventiviBindingSource)
         ' Must follow the copies so the row receives them.
         Me.PreventiviBindingSource.EndEdit()
         Immobili.PreventiviTableAdapter.Update(Immobili.SmartEstateDataSet.Preventivi)

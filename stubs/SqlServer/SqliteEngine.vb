@@ -30,6 +30,11 @@ Public Class SqliteEngine
         Dim isNew As Boolean = Not File.Exists(databaseFile)
         _connection = New SqliteConnection("Data Source=" & databaseFile)
         _connection.Open()
+        ' SQL Server enforces foreign keys; SQLite does so only when asked.
+        Using pragma As SqliteCommand = _connection.CreateCommand()
+            pragma.CommandText = "PRAGMA foreign_keys = ON"
+            pragma.ExecuteNonQuery()
+        End Using
         If isNew AndAlso schemaFile IsNot Nothing Then
             For Each batch As String In Regex.Split(File.ReadAllText(schemaFile), "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
                 Execute(batch, New Dictionary(Of String, Object), New List(Of StatementResult))

@@ -1,0 +1,69 @@
+Imports System.Reflection
+
+''' <summary>What a user does that a test can't do by calling a public member: raising a
+''' control's protected event, and answering a modal dialog.</summary>
+Public Module FormHelpers
+
+    ''' <summary>Types into a control as a user does: it takes the focus first, so the control
+    ''' that had it validates, and Tab leaves it unless tabOut is False.</summary>
+    Public Sub Type(ByVal control As Control, ByVal text As String, Optional ByVal tabOut As Boolean = True)
+        control.Focus()
+        control.Text = text
+        If tabOut Then control.Parent.SelectNextControl(control, True, True, True, True)
+    End Sub
+
+    Public Sub Pick(ByVal combo As ComboBox, ByVal value As Object)
+        combo.Focus()
+        combo.SelectedValue = value
+    End Sub
+
+    Public Sub Raise(ByVal control As Control, ByVal onEvent As String, ByVal args As EventArgs)
+        control.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {args})
+    End Sub
+
+    ''' <summary>Runs action; the first modal window that it opens is handed to answer.</summary>
+    Public Sub Answer(ByVal action As Action, ByVal answer As Action(Of Form))
+        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim answered As Boolean = False
+        Using timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso f.Visible)
+                                       If dialog Is Nothing OrElse answered Then Return
+                                       answered = True
+                                       timer.Stop()
+                                       answer(dialog)
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Assert.True(answered, "no dialog opened")
+    End Sub
+
+    ''' <summary>Answers a file dialog: types the file's path and presses its OK button.</summary>
+    Public Sub PickFile(ByVal dialog As Form, ByVal path As String)
+        Dim controls As List(Of Control) = AllControls(dialog)
+        controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+        controls.OfType(Of Button)().First(Function(b) b Is dialog.AcceptButton).PerformClick()
+    End Sub
+
+    Public Function AllControls(ByVal parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each child As Control In parent.Controls
+            found.Add(child)
+            found.AddRange(AllControls(child))
+        Next
+        Return found
+    End Function
+
+    ''' <summary>Writes a JPEG of the given size to a new temporary file.</summary>
+    Public Function JpegFile(ByVal width As Integer, ByVal height As Integer) As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".jpg")
+        Using picture As New Bitmap(width, height)
+            Using g As Graphics = Graphics.FromImage(picture)
+                g.Clear(Color.OrangeRed)
+            End Using
+            picture.Save(path, Imaging.ImageFormat.Jpeg)
+        End Using
+        Return path
+    End Function
+End Module
