@@ -8,10 +8,16 @@ Public Class SmartEstateTests
     Implements IDisposable
 
     Private ReadOnly _server As New SqlServerStandIn
-    Private ReadOnly _main As Main = Global.SmartEstate.My.MyProject.Forms.Main
+    Private ReadOnly _main As Main
 
     Public Sub New()
-        _main.Show()
+        Try
+            _main = Global.SmartEstate.My.MyProject.Forms.Main
+            _main.Show()
+        Catch
+            _server.Dispose()
+            Throw
+        End Try
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -201,7 +207,7 @@ Public Class SmartEstateTests
         Assert.Equal({2, 1, 1}, {saved.IdImmobile, saved.IdCliente, saved.IdAgente})
         Assert.Equal({"AFF", "Affitto"}, {saved.CodiceTipoOffertaImmobile, saved.Descrizione})
         Assert.Equal(New DateTime(2027, 1, 15, 10, 30, 0), saved.Appuntamento)
-        Assert.Equal(1, immobili.PreventiviDataGridView.Rows.Count)
+        Assert.Equal(1, immobili.PreventiviBindingSource.Count)
     End Sub
 
     <Fact>

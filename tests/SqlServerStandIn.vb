@@ -21,7 +21,11 @@ Public Class SqlServerStandIn
         SmartEstate.My.MySettings.Default("SmartEstateConnectionString") = ConnectionString
         Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""", IO.Path.Combine(folder, "SqlServer.exe"), port, _database, IO.Path.Combine(folder, "SmartEstate.sql")))
         start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        start.RedirectStandardError = True
         _process = Process.Start(start)
+        _process.BeginOutputReadLine()
+        _process.BeginErrorReadLine()
         Dim deadline As DateTime = DateTime.Now.AddSeconds(30)
         Do
             Try

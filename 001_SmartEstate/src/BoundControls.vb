@@ -2,37 +2,51 @@
 ' ContainerControl.Validate does nothing and CurrencyManager.EndCurrentEdit pulls no values from the
 ' controls, so what is typed in the focused box, or set in code, would not reach its row when Save
 ' is pressed; BindingSource.AddNew leaves the position where it was, so a new row would not be the
-' one shown; a null column bound to an Image or a DateTime throws instead of showing nothing; and a
+' one shown; a null column bound to an Image or a DateTime throws instead of showing nothing; a
 ' DataGridView that lets the user add rows adds one to its list as soon as it takes the focus, and
-' shows it. Each window's Validate writes the focused control's values, its binding source moves to
-' the row just added, such bindings get a value to show for null, and Immobili's grids, which only
-' list rows, add none.
+' shows it; and a BindingSource whose DataMember is a relation of the BindingSource it reads loses
+' that DataMember while the form is made. Each window's Validate writes the focused control's
+' values, its binding source moves to the row just added, such bindings get a value to show for
+' null, Immobili's grids, which only list rows, add none, and its quotes follow their relation.
 Module BoundControls
 
     ''' <summary>What Validate does on .NET: writes the focused control's values into their rows;
     ''' False when one can't be written.</summary>
     Public Function WriteBindings(ByVal focused As Control) As Boolean
         If focused Is Nothing Then Return True
-        Try
-            For Each link As Binding In focused.DataBindings
-                If link.IsBinding Then link.WriteValue()
-            Next
-        Catch ex As Exception
-            Return False
-        End Try
-        Return True
+        Dim written As Boolean = True
+        For Each link As Binding In focused.DataBindings
+            written = Write(link) AndAlso written
+        Next
+        Return written
     End Function
 
     ''' <summary>What EndEdit does on .NET: writes every control of parent bound to source into its
-    ''' row.</summary>
-    Public Sub WriteBindings(ByVal parent As Control, ByVal source As Object)
+    ''' row; a hidden control, which Mono never binds, straight into the current row.</summary>
+    Public Sub WriteBindings(ByVal parent As Control, ByVal source As BindingSource)
         For Each child As Control In parent.Controls
             For Each link As Binding In child.DataBindings
-                If link.IsBinding AndAlso link.DataSource Is source Then link.WriteValue()
+                If link.DataSource IsNot source Then Continue For
+                If link.IsBinding Then
+                    Write(link)
+                ElseIf Not child.Visible AndAlso source.Current IsNot Nothing Then
+                    CType(source.Current, DataRowView)(link.BindingMemberInfo.BindingField) = CallByName(child, link.PropertyName, CallType.Get)
+                End If
             Next
             WriteBindings(child, source)
         Next
     End Sub
+
+    ' A value that doesn't parse is left out, as .NET does for a binding with formatting enabled.
+    Private Function Write(ByVal link As Binding) As Boolean
+        If Not link.IsBinding Then Return True
+        Try
+            link.WriteValue()
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
 
     ''' <summary>Moves source to a row that AddNew has just added to it.</summary>
     Public Sub FollowNewRow(ByVal source As BindingSource, ByVal e As System.ComponentModel.ListChangedEventArgs)
@@ -68,6 +82,7 @@ Partial Class Immobili
         Me.FotoPictureBox.DataBindings("Image").NullValue = New Bitmap(1, 1)
         Me.ImmobiliDataGridView.AllowUserToAddRows = False
         Me.PreventiviDataGridView.AllowUserToAddRows = False
+        Me.PreventiviBindingSource.DataMember = "FK__Preventivi"
         MyBase.OnLoad(e)
     End Sub
 
