@@ -115,8 +115,7 @@ Public Class SmartEstateTests
         immobili.TabControl1.SelectedTab = immobili.TabPage2
         Type(immobili.ZonaTextBox, "Centro")
         Type(immobili.PrezzoMaxTextBox, "300000")
-        immobili.ValutazioneGaugeControl.Focus()
-        immobili.ValutazioneGaugeControl.Value = 8
+        Raise(immobili.ValutazioneGaugeControl, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, immobili.ValutazioneGaugeControl.Width * 8 \ 10, 5, 0))
         immobili.ImmobiliBindingNavigatorSaveItem.PerformClick()
         Type(immobili.ZonaTextBox, "Periferia")
         immobili.ImmobiliBindingNavigatorSaveItem.PerformClick()

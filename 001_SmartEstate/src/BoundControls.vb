@@ -4,10 +4,12 @@
 ' is pressed; BindingSource.AddNew leaves the position where it was, so a new row would not be the
 ' one shown; a null column bound to an Image or a DateTime throws instead of showing nothing; a
 ' DataGridView that lets the user add rows adds one to its list as soon as it takes the focus, and
-' shows it; and a BindingSource whose DataMember is a relation of the BindingSource it reads loses
-' that DataMember while the form is made. Each window's Validate writes the focused control's
-' values, its binding source moves to the row just added, such bindings get a value to show for
-' null, Immobili's grids, which only list rows, add none, and its quotes follow their relation.
+' shows it; a BindingSource whose DataMember is a relation of the BindingSource it reads loses that
+' DataMember while the form is made; and an empty box bound to a number can't be parsed, so the
+' focus can't leave it. Each window's Validate writes the focused control's values, its binding
+' source moves to the row just added, such bindings get a value to show for null, Immobili's grids,
+' which only list rows, add none, its quotes follow their relation, and its empty boxes stand for
+' null.
 Module BoundControls
 
     ''' <summary>What Validate does on .NET: writes the focused control's values into their rows;
@@ -48,6 +50,20 @@ Module BoundControls
         End Try
     End Function
 
+    ''' <summary>Lets an empty box bound to a number stand for null, as .NET's formatting does.</summary>
+    Public Sub EmptyMeansNull(ByVal parent As Control)
+        For Each child As Control In parent.Controls
+            For Each link As Binding In child.DataBindings
+                AddHandler link.Parse, AddressOf ParseEmpty
+            Next
+            EmptyMeansNull(child)
+        Next
+    End Sub
+
+    Private Sub ParseEmpty(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If TypeOf e.Value Is String AndAlso CStr(e.Value).Length = 0 AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
+    End Sub
+
     ''' <summary>Moves source to a row that AddNew has just added to it.</summary>
     Public Sub FollowNewRow(ByVal source As BindingSource, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex < source.Count AndAlso CType(source(e.NewIndex), DataRowView).IsNew Then
@@ -83,6 +99,7 @@ Partial Class Immobili
         Me.ImmobiliDataGridView.AllowUserToAddRows = False
         Me.PreventiviDataGridView.AllowUserToAddRows = False
         Me.PreventiviBindingSource.DataMember = "FK__Preventivi"
+        EmptyMeansNull(Me)
         MyBase.OnLoad(e)
     End Sub
 

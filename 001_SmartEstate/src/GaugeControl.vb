@@ -63,18 +63,22 @@ Namespace GaugeEditBox
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             MyBase.OnMouseDown(e)
-            If e.Button = MouseButtons.Left Then Me.Value = ValueAt(e.X)
+            If e.Button = MouseButtons.Left Then SetFrom(e.X)
         End Sub
 
         Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
             MyBase.OnMouseMove(e)
-            If e.Button = MouseButtons.Left Then Me.Value = ValueAt(e.X)
+            If e.Button = MouseButtons.Left Then SetFrom(e.X)
         End Sub
 
-        Private Function ValueAt(ByVal x As Integer) As Integer
-            If Me.ClientSize.Width <= 0 Then Return _min
-            Return _min + CInt(Math.Round(x * (_max - _min) / Me.ClientSize.Width))
-        End Function
+        ' Sets Value from a point of the bar and writes it to the bound row at once, as the user's
+        ' edit: a gauge that never takes the focus is never validated.
+        Private Sub SetFrom(ByVal x As Integer)
+            If Me.ClientSize.Width > 0 Then Me.Value = _min + CInt(Math.Round(x * (_max - _min) / Me.ClientSize.Width))
+            For Each link As Binding In Me.DataBindings
+                link.WriteValue()
+            Next
+        End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
