@@ -86,7 +86,7 @@ Partial Class Immobili
         'CAPLabel
         '
         Me.CAPLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.CAPLabel.Location = New System.Drawing.Point(7, 182)
+        Me.CAPLabel.Location = New System.Drawing.Point(7, 154)
         Me.CAPLabel.Name = "CAPLabel"
         Me.CAPLabel.Size = New System.Drawing.Size(56, 14)
         Me.CAPLabel.Text = "CAP:"
@@ -94,7 +94,7 @@ Partial Class Immobili
         'ZonaLabel
         '
         Me.ZonaLabel.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.ZonaLabel.Location = New System.Drawing.Point(7, 154)
+        Me.ZonaLabel.Location = New System.Drawing.Point(7, 182)
         Me.ZonaLabel.Name = "ZonaLabel"
         Me.ZonaLabel.Size = New System.Drawing.Size(56, 14)
         Me.ZonaLabel.Text = "Zona:"

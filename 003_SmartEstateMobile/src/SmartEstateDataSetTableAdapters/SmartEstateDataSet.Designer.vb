@@ -343,7 +343,8 @@ Namespace SmartEstateDataSetUtil
         Public Shared Function IsRunTime() As Boolean
             Dim asm As Reflection.Assembly = GetType(Integer).Assembly
             If Not asm Is Nothing Then
-                If asm.FullName.ToUpper.EndsWith("969DB8053D3322AC") Then
+                ' The device's runtime, or a desktop one running the program (not a designer).
+                If asm.FullName.ToUpper.EndsWith("969DB8053D3322AC") OrElse Global.System.ComponentModel.LicenseManager.UsageMode = Global.System.ComponentModel.LicenseUsageMode.Runtime Then
                     Return True
                 Else
                     Return False
