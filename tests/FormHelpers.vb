@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' WinForms windows share one display and one focus: tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>What a user does that a test can't do by calling a public member: raising a
 ''' control's protected event, and answering a modal dialog.</summary>
 Public Module FormHelpers
@@ -45,6 +48,11 @@ Public Module FormHelpers
         controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
         controls.OfType(Of Button)().First(Function(b) b Is dialog.AcceptButton).PerformClick()
     End Sub
+
+    ''' <summary>The text of a message box, which Mono's message box form keeps to itself.</summary>
+    Public Function MessageText(ByVal messageBox As Form) As String
+        Return CStr(messageBox.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(messageBox))
+    End Function
 
     Public Function AllControls(ByVal parent As Control) As List(Of Control)
         Dim found As New List(Of Control)

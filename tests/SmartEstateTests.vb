@@ -14,6 +14,7 @@ Public Class SmartEstateTests
         Try
             _main = Global.SmartEstate.My.MyProject.Forms.Main
             _main.Show()
+            _main.Activate()
         Catch
             _server.Dispose()
             Throw

@@ -50,20 +50,6 @@ Module BoundControls
         End Try
     End Function
 
-    ''' <summary>Lets an empty box bound to a number stand for null, as .NET's formatting does.</summary>
-    Public Sub EmptyMeansNull(ByVal parent As Control)
-        For Each child As Control In parent.Controls
-            For Each link As Binding In child.DataBindings
-                AddHandler link.Parse, AddressOf ParseEmpty
-            Next
-            EmptyMeansNull(child)
-        Next
-    End Sub
-
-    Private Sub ParseEmpty(ByVal sender As Object, ByVal e As ConvertEventArgs)
-        If TypeOf e.Value Is String AndAlso CStr(e.Value).Length = 0 AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
-    End Sub
-
     ''' <summary>Moves source to a row that AddNew has just added to it.</summary>
     Public Sub FollowNewRow(ByVal source As BindingSource, ByVal e As System.ComponentModel.ListChangedEventArgs)
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso e.NewIndex < source.Count AndAlso CType(source(e.NewIndex), DataRowView).IsNew Then
