@@ -24,22 +24,22 @@ Public Module FormHelpers
         control.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {args})
     End Sub
 
-    ''' <summary>Runs action; the first modal window that it opens is handed to answer.</summary>
-    Public Sub Answer(ByVal action As Action, ByVal answer As Action(Of Form))
-        Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
-        Dim answered As Boolean = False
+    ''' <summary>Runs action; each window that it opens in turn is handed to the next answer.</summary>
+    Public Sub Answer(ByVal action As Action, ByVal ParamArray answers() As Action(Of Form))
+        Dim seen As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim answered As Integer = 0
         Using timer As New Timer With {.Interval = 200}
             AddHandler timer.Tick, Sub()
-                                       Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not before.Contains(f) AndAlso f.Visible)
-                                       If dialog Is Nothing OrElse answered Then Return
-                                       answered = True
-                                       timer.Stop()
-                                       answer(dialog)
+                                       Dim window As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not seen.Contains(f) AndAlso f.Visible)
+                                       If window Is Nothing OrElse answered = answers.Length Then Return
+                                       seen.Add(window)
+                                       answered += 1
+                                       answers(answered - 1)(window)
                                    End Sub
             timer.Start()
             action()
         End Using
-        Assert.True(answered, "no dialog opened")
+        Assert.True(answered = answers.Length, answered & " of " & answers.Length & " windows opened")
     End Sub
 
     ''' <summary>Answers a file dialog: types the file's path and presses its OK button.</summary>

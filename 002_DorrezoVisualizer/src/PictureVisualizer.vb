@@ -2,7 +2,7 @@ Imports System.IO
 
 Imports Microsoft.VisualStudio.DebuggerVisualizers
 
-<System.Diagnostics.DebuggerVisualizer("Dorrezo.Visualizer.Visualizer", "Dorrezo.Visualizer.PictureVisualizerSource")> _
+<System.Diagnostics.DebuggerVisualizer("Dorrezo.Visualizer.PictureVisualizer", "Dorrezo.Visualizer.PictureVisualizerSource")> _
 Public Class PictureVisualizer
     Inherits DialogDebuggerVisualizer
 
