@@ -207,7 +207,7 @@ Public Class SmartEstateTests
         Assert.Equal({2, 1, 1}, {saved.IdImmobile, saved.IdCliente, saved.IdAgente})
         Assert.Equal({"AFF", "Affitto"}, {saved.CodiceTipoOffertaImmobile, saved.Descrizione})
         Assert.Equal(New DateTime(2027, 1, 15, 10, 30, 0), saved.Appuntamento)
-        Assert.Equal(1, immobili.PreventiviBindingSource.Count)
+        Assert.Equal("Luigi", immobili.PreventiviDataGridView.Rows(0).Cells(immobili.AgenteDataGridViewTextBoxColumn.Index).FormattedValue)
     End Sub
 
     <Fact>

@@ -89,6 +89,14 @@ Partial Class Immobili
         MyBase.OnLoad(e)
     End Sub
 
+    ' The quotes' grid bound its columns while its binding source read the wrong list: once the
+    ' window is made, it binds them again.
+    Protected Overrides Sub OnShown(ByVal e As EventArgs)
+        Me.PreventiviDataGridView.DataSource = Nothing
+        Me.PreventiviDataGridView.DataSource = Me.PreventiviBindingSource
+        MyBase.OnShown(e)
+    End Sub
+
     Public Shadows Function Validate() As Boolean
         Return WriteBindings(Me.ActiveControl)
     End Function
