@@ -41,23 +41,28 @@ Public Class TdsSession
                 Dim type As Byte
                 Dim message As Byte() = ReadMessage(type)
                 If message Is Nothing Then Exit Do
-                Select Case type
-                    Case PacketPreLogin
-                        PreLogin()
-                    Case PacketLogin
-                        Login(message)
-                    Case PacketSqlBatch
-                        Dim headers As Integer = BitConverter.ToInt32(message, 0)
-                        Run(Encoding.Unicode.GetString(message, headers, message.Length - headers), New Dictionary(Of String, Object), False)
-                    Case PacketRpc
-                        Rpc(message)
-                    Case PacketAttention
-                        Dim reply As New MemoryStream
-                        WriteDone(reply, TokenDone, DoneAttention, 0, 0)
-                        Send(reply)
-                    Case Else
-                        SendError("Unsupported TDS packet type " & type)
-                End Select
+                Try
+                    Select Case type
+                        Case PacketPreLogin
+                            PreLogin()
+                        Case PacketLogin
+                            Login(message)
+                        Case PacketSqlBatch
+                            Dim headers As Integer = BitConverter.ToInt32(message, 0)
+                            Run(Encoding.Unicode.GetString(message, headers, message.Length - headers), New Dictionary(Of String, Object), False)
+                        Case PacketRpc
+                            Rpc(message)
+                        Case PacketAttention
+                            Dim reply As New MemoryStream
+                            WriteDone(reply, TokenDone, DoneAttention, 0, 0)
+                            Send(reply)
+                        Case Else
+                            SendError("Unsupported TDS packet type " & type)
+                    End Select
+                Catch ex As Exception When Not TypeOf ex Is IOException
+                    ' A request that can't be read is answered with an error, as the server does.
+                    SendError(ex.Message)
+                End Try
             Loop
         Catch ex As IOException
         Catch ex As ObjectDisposedException
