@@ -24,6 +24,7 @@ Public Class SmartEstateMobileTests
         _immobili = Global.SmartEstateMobile.My.MyProject.Forms.Immobili
         _immobili.Show()
         _immobili.Activate()
+        Application.DoEvents()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -68,7 +69,9 @@ Public Class SmartEstateMobileTests
     Public Sub UpdateSavesEditedFieldsOfAnyRowsAndSaysSo()
         Type(_immobili.ZonaTextBox, "Navigli")
         _immobili.cmdSuc.PerformClick()
-        Type(_immobili.CittaTextBox, "Asti", tabOut:=False)
+        ' In the running program the binding has begun an edit of the listing shown, as here.
+        CType(_immobili.ImmobiliBindingSource.Current, System.ComponentModel.IEditableObject).BeginEdit()
+        Type(_immobili.CittaTextBox, "Asti")
         Dim said As String = Nothing
         _immobili.Button1.Focus()
         Answer(Sub() _immobili.Button1.PerformClick(), Sub(box)

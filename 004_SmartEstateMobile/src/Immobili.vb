@@ -25,7 +25,9 @@ Public Class Immobili
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' Saves every changed row of the table, not only the one shown.
+        ' Saves every changed row of the table, not only the one shown; EndEdit first ends the edit
+        ' of the one shown, which Update would pass over.
+        Me.ImmobiliBindingSource.EndEdit()
         Me.ImmobiliTableAdapter.Update(Me.SmartEstateDataSet.Immobili)
         MessageBox.Show("Aggiornamento riuscito")
     End Sub
