@@ -97,7 +97,7 @@ Public Class SmartEstateMobileTests
 
     <Fact>
     Public Sub CameraPicksAPictureStoredAsJpegThatUpdateSaves()
-        Dim png As String = IO.Path.ChangeExtension(JpegFile(1, 1), ".png")
+        Dim png As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".png")
         Using picture As New Bitmap(64, 48)
             picture.Save(png, Imaging.ImageFormat.Png)
         End Using
