@@ -1,5 +1,6 @@
 Imports System.Data.SqlClient
 Imports SmartEstate
+Imports Microsoft.VisualBasic.ApplicationServices
 Imports SmartEstate.SmartEstateDataSetTableAdapters
 
 ''' <summary>SmartEstate's jobs through its windows as Main opens them, against the SQL Server
@@ -143,6 +144,35 @@ Public Class SmartEstateTests
         Type(immobili.ZonaTextBox, "Changed here", tabOut:=False)
         Assert.Throws(Of DBConcurrencyException)(Sub() immobili.ImmobiliBindingNavigatorSaveItem.PerformClick())
         Assert.Equal("Changed elsewhere", elsewhere.GetData()(0).Zona)
+    End Sub
+
+    <Fact>
+    Public Sub AnErrorAWindowLetsThroughIsShownAndEndsTheProgramOnlyOnAbort()
+        Dim agenti As Agenti = Open(Of Agenti)(_main.AgentiToolStripMenuItem)
+        agenti.BindingNavigatorAddNewItem.PerformClick()
+        Type(agenti.NomeTextBox, "Luigi")
+        Dim thrown As Exception = Record.Exception(Sub() agenti.AgentiBindingNavigatorSaveItem.PerformClick())
+        Dim application As New Global.SmartEstate.My.MyApplication
+        Dim shown As String = Nothing
+        Dim answerWith As Func(Of DialogResult, Action(Of Form)) =
+            Function(choice) Sub(dialog)
+                                 shown = String.Join(" ", AllControls(dialog).Select(Function(c) c.Text))
+                                 dialog.DialogResult = choice
+                             End Sub
+
+        ' Through the framework, as WinForms hands it an error; on Abort it would end this process too.
+        Dim ignored As New UnhandledExceptionEventArgs(True, thrown)
+        Answer(Sub() GetType(WindowsFormsApplicationBase).GetMethod("OnUnhandledException", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(application, New Object() {ignored}), answerWith(DialogResult.Ignore))
+        Assert.Contains(thrown.Message, shown)
+        Assert.False(ignored.ExitApplication)
+        Dim aborted As New UnhandledExceptionEventArgs(True, thrown)
+        Answer(Sub() application.GetType().GetMethod("MyApplication_UnhandledException", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(application, New Object() {application, aborted}), answerWith(DialogResult.Abort))
+        Assert.True(aborted.ExitApplication)
+
+        Type(agenti.CAPTextBox, "20121")
+        Pick(agenti.IdAgenziaComboBox, 1)
+        agenti.AgentiBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("Luigi", Assert.Single(New AgentiTableAdapter().GetData()).Nome)
     End Sub
 
     <Fact>
