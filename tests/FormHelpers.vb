@@ -4,7 +4,7 @@ Imports System.Reflection
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>What a user does that a test can't do by calling a public member: raising a
-''' control's protected event, and answering a modal dialog.</summary>
+''' control's (or the application's) protected event, and answering a modal dialog.</summary>
 Public Module FormHelpers
 
     ''' <summary>Types into a control as a user does: it takes the focus first, so the control
@@ -20,8 +20,8 @@ Public Module FormHelpers
         combo.SelectedValue = value
     End Sub
 
-    Public Sub Raise(ByVal control As Control, ByVal onEvent As String, ByVal args As EventArgs)
-        control.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {args})
+    Public Sub Raise(ByVal source As Object, ByVal onEvent As String, ByVal args As EventArgs)
+        source.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(source, New Object() {args})
     End Sub
 
     ''' <summary>Runs action; each window that it opens in turn is handed to the next answer.</summary>

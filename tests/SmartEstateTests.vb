@@ -162,7 +162,7 @@ Public Class SmartEstateTests
 
         ' Through the framework, as WinForms hands it an error; on Abort it would end this process too.
         Dim ignored As New UnhandledExceptionEventArgs(True, thrown)
-        Answer(Sub() GetType(WindowsFormsApplicationBase).GetMethod("OnUnhandledException", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(application, New Object() {ignored}), answerWith(DialogResult.Ignore))
+        Answer(Sub() Raise(application, "OnUnhandledException", ignored), answerWith(DialogResult.Ignore))
         Assert.Contains(thrown.Message, shown)
         Assert.False(ignored.ExitApplication)
         Dim aborted As New UnhandledExceptionEventArgs(True, thrown)
