@@ -4,13 +4,23 @@ Imports Microsoft.VisualStudio.DebuggerVisualizers
 ''' <summary>The visualizers as the debugger runs them, through the stand-in host.</summary>
 Public Class DorrezoVisualizerTests
 
+    ''' <summary>The visualizer and its source whose type names end in name, as the assembly's
+    ''' DebuggerVisualizer attributes offer them to the debugger for target.</summary>
+    Private Shared Function Offered(ByVal target As Object, ByVal name As String) As Type()
+        Dim assembly As Reflection.Assembly = GetType(PictureVisualizer).Assembly
+        Dim attribute As DebuggerVisualizerAttribute = assembly.GetCustomAttributes(GetType(DebuggerVisualizerAttribute), False).Cast(Of DebuggerVisualizerAttribute)().
+            Single(Function(a) a.Target IsNot Nothing AndAlso a.Target.IsInstanceOfType(target) AndAlso a.VisualizerTypeName.EndsWith(name))
+        Return {assembly.GetType(attribute.VisualizerTypeName, True), assembly.GetType(attribute.VisualizerObjectSourceTypeName, True)}
+    End Function
+
     <Fact>
     Public Sub PictureVisualizerShowsTheImagesPixelsInPicViewer()
         Dim picture As New Bitmap(3, 2)
         picture.SetPixel(0, 0, Color.Red)
         picture.SetPixel(2, 1, Color.Blue)
         Dim shown As Bitmap = Nothing
-        Answer(Sub() Call New VisualizerDevelopmentHost(picture, GetType(PictureVisualizer), GetType(PictureVisualizerSource)).ShowVisualizer(),
+        Dim visualizer As Type() = Offered(picture, ".PictureVisualizer")
+        Answer(Sub() Call New VisualizerDevelopmentHost(picture, visualizer(0), visualizer(1)).ShowVisualizer(),
                Sub(viewer)
                    shown = New Bitmap(CType(viewer, PicViewer).pic.Image)
                    viewer.Close()
@@ -58,7 +68,9 @@ Public Class DorrezoVisualizerTests
         Dim path As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", folder)
         Try
-            Call New VisualizerDevelopmentHost(New Bitmap(1, 1), GetType(FunnyVisualizer), GetType(FunnyVisualizerSource)).ShowVisualizer()
+            Dim picture As New Bitmap(1, 1)
+            Dim visualizer As Type() = Offered(picture, ".FunnyVisualizer")
+            Call New VisualizerDevelopmentHost(picture, visualizer(0), visualizer(1)).ShowVisualizer()
         Finally
             Environment.SetEnvironmentVariable("PATH", path)
         End Try

@@ -12,7 +12,8 @@ Public Class FunnyLauncher
         Try
             ' Starts the process named "sol" at once; any failure is only shown in a message
             ' box and never rethrown.
-            System.Diagnostics.Process.Start("sol")
+            Using System.Diagnostics.Process.Start("sol")
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         Finally

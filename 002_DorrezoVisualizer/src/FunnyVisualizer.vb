@@ -3,7 +3,7 @@ Imports System.IO
 
 Imports Microsoft.VisualStudio.DebuggerVisualizers
 
-<System.Diagnostics.DebuggerVisualizer("Dorrezo.Visualizer.FunnyVisualizer", "Dorrezo.Visualizer.FunnyVisualizerSource")>
+<Assembly: System.Diagnostics.DebuggerVisualizer("Dorrezo.Visualizer.FunnyVisualizer", "Dorrezo.Visualizer.FunnyVisualizerSource", Target:=GetType(System.Drawing.Image))>
 Public Class FunnyVisualizer
     Inherits DialogDebuggerVisualizer
 

@@ -47,7 +47,8 @@ Public Class PicViewer
         Opacity = 1.0
     End Sub
     Private Sub pic_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pic.MouseLeave
-
+        ' The picture fills the form, so leaving it is leaving the form.
+        Opacity = 0.2
     End Sub
 
     Private Sub PicViewer_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MouseLeave

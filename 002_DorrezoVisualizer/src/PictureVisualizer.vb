@@ -2,7 +2,7 @@ Imports System.IO
 
 Imports Microsoft.VisualStudio.DebuggerVisualizers
 
-<System.Diagnostics.DebuggerVisualizer("Dorrezo.Visualizer.PictureVisualizer", "Dorrezo.Visualizer.PictureVisualizerSource")> _
+<Assembly: System.Diagnostics.DebuggerVisualizer("Dorrezo.Visualizer.PictureVisualizer", "Dorrezo.Visualizer.PictureVisualizerSource", Target:=GetType(System.Drawing.Image))>
 Public Class PictureVisualizer
     Inherits DialogDebuggerVisualizer
 
