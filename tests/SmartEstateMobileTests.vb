@@ -52,6 +52,8 @@ Public Class SmartEstateMobileTests
     Public Sub StartShowsTheFirstListing()
         Assert.Equal("Main", _immobili.Text)
         Assert.Equal({"IM-1", "Centro", "Milano"}, {_immobili.CodiceImmobileTextBox.Text, _immobili.ZonaTextBox.Text, _immobili.CittaTextBox.Text})
+        Assert.InRange(_immobili.CAPLabel.Top - _immobili.CAPTextBox.Top, 0, _immobili.CAPTextBox.Height)
+        Assert.InRange(_immobili.ZonaLabel.Top - _immobili.ZonaTextBox.Top, 0, _immobili.ZonaTextBox.Height)
     End Sub
 
     <Fact>
@@ -93,6 +95,27 @@ Public Class SmartEstateMobileTests
                                                              Assert.False(foto.Visible)
                                                          End Sub)
         Assert.Equal(New Size(40, 30), shown)
+
+        _immobili.cmdSuc.PerformClick()
+        Dim empty As Boolean
+        Answer(Sub() _immobili.MenuItem4.PerformClick(), Sub(form)
+                                                             empty = TypeOf form Is Foto AndAlso CType(form, Foto).pic.Image Is Nothing
+                                                             form.Close()
+                                                         End Sub)
+        Assert.True(empty)
+    End Sub
+
+    <Fact>
+    Public Sub FotoWithNoListingsOpensNothing()
+        Using connection As New SqliteConnection("Data Source=" & _database), command As SqliteCommand = connection.CreateCommand()
+            connection.Open()
+            command.CommandText = "DELETE FROM Immobili"
+            command.ExecuteNonQuery()
+        End Using
+        Using immobili As New Immobili
+            immobili.Show()
+            Answer(Sub() immobili.MenuItem4.PerformClick())
+        End Using
     End Sub
 
     <Fact>
@@ -101,15 +124,22 @@ Public Class SmartEstateMobileTests
         Using picture As New Bitmap(64, 48)
             picture.Save(png, Imaging.ImageFormat.Png)
         End Using
+        Dim notPicture As String = IO.Path.GetTempFileName()
         Dim shown As Size
+        Dim said As String = Nothing
         Answer(Sub() _immobili.MenuItem4.PerformClick(), Sub(form)
                                                              Dim foto As Foto = CType(form, Foto)
+                                                             Answer(Sub() foto.MenuItem2.PerformClick(), Sub(dialog) PickFile(dialog, notPicture), Sub(box)
+                                                                                                                                                       said = MessageText(box)
+                                                                                                                                                       box.Close()
+                                                                                                                                                   End Sub)
                                                              Answer(Sub() foto.MenuItem2.PerformClick(), Sub(dialog) PickFile(dialog, png))
                                                              shown = foto.pic.Image.Size
                                                              foto.MenuItem1.PerformClick()
                                                          End Sub)
         Answer(Sub() _immobili.Button1.PerformClick(), Sub(box) box.Close())
 
+        Assert.False(String.IsNullOrEmpty(said))
         Assert.Equal(New Size(64, 48), shown)
         Dim saved As Byte() = CType(Listings()(0)(3), Byte())
         Assert.Equal({&HFF, &HD8}, {CInt(saved(0)), CInt(saved(1))})

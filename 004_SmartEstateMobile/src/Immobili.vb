@@ -33,6 +33,8 @@ Public Class Immobili
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+        ' With no listings there is no row whose photo could be shown.
+        If ImmobiliBindingSource.Current Is Nothing Then Exit Sub
         Dim f As New Foto
         Dim fotoRow As Global.System.Data.DataRowView
         Dim fRow As Global.SmartEstateMobile.SmartEstateDataSet.ImmobiliRow
@@ -45,6 +47,7 @@ Public Class Immobili
 
 
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
 End Class
