@@ -177,16 +177,25 @@ Public Class SmartEstateTests
 
     <Fact>
     Public Sub ImmobiliPhotoLoadedWithCaricaIsSavedAndShownWhenReopened()
-        AddListing("IM-1", "APP")
-        Dim immobili As Immobili = Open(Of Immobili)(_main.ImmobiliToolStripMenuItem)
         Dim jpeg As String = JpegFile(64, 48)
+        Dim immobili As Immobili = Open(Of Immobili)(_main.ImmobiliToolStripMenuItem)
+        ' With no listing to take a photo, Carica opens no file dialog.
+        immobili.TabControl1.SelectedTab = immobili.TabPage3
+        Dim refused As Exception = Record.Exception(Sub() Answer(Sub() immobili.cmdCarica.PerformClick(), Sub(dialog) PickFile(dialog, jpeg)))
+        Assert.Contains("0 of 1 windows opened", refused?.Message)
+        immobili.Close()
+
+        AddListing("IM-1", "APP")
+        immobili = Open(Of Immobili)(_main.ImmobiliToolStripMenuItem)
         immobili.TabControl1.SelectedTab = immobili.TabPage3
         Answer(Sub() immobili.cmdCarica.PerformClick(), Sub(dialog) PickFile(dialog, jpeg))
         immobili.ImmobiliBindingNavigatorSaveItem.PerformClick()
         immobili.Close()
 
         immobili = Open(Of Immobili)(_main.ImmobiliToolStripMenuItem)
-        Assert.False(immobili.SmartEstateDataSet.Immobili(0).IsFotoNull())
+        Using source As New Bitmap(jpeg), saved As New Bitmap(New IO.MemoryStream(immobili.SmartEstateDataSet.Immobili(0).Foto))
+            Assert.Equal(source.GetPixel(10, 10).ToArgb(), saved.GetPixel(10, 10).ToArgb())
+        End Using
         Assert.Equal(New Size(64, 48), immobili.FotoPictureBox.Image.Size)
     End Sub
 
@@ -215,6 +224,7 @@ Public Class SmartEstateTests
     Public Sub PreventiviOpensOnTheListingAndSavesTheQuoteWithTheChosenNames()
         Call New AgentiTableAdapter().Insert(Nothing, "20121", Nothing, 1, Nothing, "Luigi", Nothing, "Bianchi", Nothing)
         Call New ClientiTableAdapter().Insert(1, "Mario", "Rossi", Nothing, Nothing, Nothing, Nothing, Nothing)
+        Call New ClientiTableAdapter().Insert(1, "Anna", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing)
         AddListing("IM-1", "APP")
         AddListing("IM-2", "VIL")
         Dim immobili As Immobili = Open(Of Immobili)(_main.ImmobiliToolStripMenuItem)
@@ -238,6 +248,15 @@ Public Class SmartEstateTests
         Assert.Equal({"AFF", "Affitto"}, {saved.CodiceTipoOffertaImmobile, saved.Descrizione})
         Assert.Equal(New DateTime(2027, 1, 15, 10, 30, 0), saved.Appuntamento)
         Assert.Equal("Luigi", immobili.PreventiviDataGridView.Rows(0).Cells(immobili.AgenteDataGridViewTextBoxColumn.Index).FormattedValue)
+
+        ' A client without a surname: the other names are still copied.
+        preventivi.BindingNavigatorAddNewItem.PerformClick()
+        Pick(preventivi.IdClienteComboBox, 2)
+        Pick(preventivi.IdAgenteComboBox, 1)
+        Pick(preventivi.CodiceTipoOffertaImmobileComboBox, "VEN")
+        preventivi.PreventiviBindingNavigatorSaveItem.PerformClick()
+        shown = immobili.SmartEstateDataSet.Preventivi.Cast(Of SmartEstateDataSet.PreventiviRow)().Single(Function(p) p.IdCliente = 2)
+        Assert.Equal({"Luigi", "Anna", "Vendita"}, {shown.Agente, shown.Nome, shown.Descrizione})
     End Sub
 
     <Fact>

@@ -2,7 +2,8 @@
 ' ContainerControl.Validate does nothing and CurrencyManager.EndCurrentEdit pulls no values from the
 ' controls, so what is typed in the focused box, or set in code, would not reach its row when Save
 ' is pressed; BindingSource.AddNew leaves the position where it was, so a new row would not be the
-' one shown; a null column bound to an Image or a DateTime throws instead of showing nothing; a
+' one shown; a null column bound to an Image or a DateTime throws instead of showing nothing, and one
+' bound to a Tag gives it DBNull, not Nothing, which no name can be copied from; a
 ' DataGridView that lets the user add rows adds one to its list as soon as it takes the focus, and
 ' shows it; a BindingSource whose DataMember is a relation of the BindingSource it reads loses that
 ' DataMember while the form is made; and an empty box bound to a number can't be parsed, so the
@@ -109,6 +110,9 @@ End Class
 Partial Class Preventivi
     Protected Overrides Sub OnLoad(ByVal e As EventArgs)
         Me.AppuntamentoDateTimePicker.DataBindings("Value").NullValue = Me.AppuntamentoDateTimePicker.Value
+        For Each box As TextBox In {Me.AgenteTextBox, Me.NomeTextBox, Me.CognomeTextBox, Me.DescrizioneTextBox}
+            box.DataBindings("Tag").NullValue = String.Empty
+        Next
         MyBase.OnLoad(e)
     End Sub
 

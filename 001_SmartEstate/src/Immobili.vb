@@ -24,6 +24,8 @@ Public Class Immobili
     End Sub
 
     Private Sub cmdCarica_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCarica.Click
+        ' With no listings there is no row to take the photo.
+        If ImmobiliBindingSource.Current Is Nothing Then Exit Sub
 
         Dim dialog As OpenFileDialog = New OpenFileDialog
         dialog.FileName = "*.jpg"
@@ -36,7 +38,8 @@ Public Class Immobili
             Dim ms As New System.IO.MemoryStream()
             Using ms
                 photo = New Bitmap(Me.FotoPictureBox.Image)
-                photo.Save(ms, System.Drawing.Imaging.ImageFormat.Gif)
+                photo.Save(ms, System.Drawing.Imaging.ImageFormat.Png)
+                photo.Dispose()
                 ' The photo bytes go into the current listing row and reach the database only when
                 ' Save is pressed.
                 Dim rowView As DataRowView = ImmobiliBindingSource.Current

@@ -10,7 +10,9 @@ Public Class Preventivi
             Me.CognomeTextBox.Text = Me.CognomeTextBox.Tag
             Me.DescrizioneTextBox.Text = Me.DescrizioneTextBox.Tag()
         Catch ex As Exception
-
+            ' The quote is not saved with names that were not copied.
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         WriteBindings(Me, Me.PreventiviBindingSource)
         ' Must follow the copies so the row receives them.
