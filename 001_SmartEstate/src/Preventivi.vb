@@ -8,7 +8,7 @@ Public Class Preventivi
             Me.AgenteTextBox.Text = Me.AgenteTextBox.Tag
             Me.NomeTextBox.Text = Me.NomeTextBox.Tag
             Me.CognomeTextBox.Text = Me.CognomeTextBox.Tag
-            Me.DescrizioneTextBox.Text = Me.DescrizioneTextBox.Tag()
+            Me.DescrizioneTextBox.Text = Me.DescrizioneTextBox.Tag
         Catch ex As Exception
             ' The quote is not saved with names that were not copied.
             System.Windows.Forms.MessageBox.Show(ex.Message)

@@ -4,7 +4,7 @@ Public Class Immobili
         Me.Close()
     End Sub
 
-    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Immobili_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If SmartEstateDataSetUtil.DesignerUtil.IsRunTime Then
             ' Runs only at run time, so the designer never touches the database.
             Me.ImmobiliTableAdapter.Fill(Me.SmartEstateDataSet.Immobili)
